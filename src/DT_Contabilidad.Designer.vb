@@ -72,6 +72,9 @@ Partial Public Class DT_Contabilidad
             If (Not (ds.Tables("TB_MAYOR_ANALITICO")) Is Nothing) Then
                 MyBase.Tables.Add(New TB_MAYOR_ANALITICODataTable(ds.Tables("TB_MAYOR_ANALITICO")))
             End If
+            If (Not (ds.Tables("TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO")) Is Nothing) Then
+                MyBase.Tables.Add(New TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADODataTable(ds.Tables("TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -234,6 +237,9 @@ Partial Public Class DT_Contabilidad
             If (Not (ds.Tables("TB_MAYOR_ANALITICO")) Is Nothing) Then
                 MyBase.Tables.Add(New TB_MAYOR_ANALITICODataTable(ds.Tables("TB_MAYOR_ANALITICO")))
             End If
+            If (Not (ds.Tables("TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO")) Is Nothing) Then
+                MyBase.Tables.Add(New TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADODataTable(ds.Tables("TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -302,6 +308,12 @@ Partial Public Class DT_Contabilidad
                 Me.tableTB_MAYOR_ANALITICO.InitVars
             End If
         End If
+        Me.tableTB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO = CType(MyBase.Tables("TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO"),TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADODataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO) Is Nothing) Then
+                Me.tableTB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO.InitVars
+            End If
+        End If
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -324,6 +336,8 @@ Partial Public Class DT_Contabilidad
         MyBase.Tables.Add(Me.tableTB_VOUCHER)
         Me.tableTB_MAYOR_ANALITICO = New TB_MAYOR_ANALITICODataTable()
         MyBase.Tables.Add(Me.tableTB_MAYOR_ANALITICO)
+        Me.tableTB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO = New TB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADODataTable()
+        MyBase.Tables.Add(Me.tableTB_SUNAT_13_1_INVENTARIO_PERMANENTE_VALORIZADO)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -109,7 +109,7 @@ Partial Class Rpt_Sunat_13_1_Inventario_Permanente_Valorizado
         Me.SqlSelectCommand1 = New System.Data.SqlClient.SqlCommand()
         Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
         Me.SqlDataAdapter1 = New System.Data.SqlClient.SqlDataAdapter()
-        Me.DT_Contabilidad_OK1 = New Reportes.Win.DT_Contabilidad_OK()
+        Me.DT_Contabilidad_OK1 = New Reportes.Win.DT_Contabilidad()
         Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand()
         Me.txtCostoTotalProducto_Saldo = New DevExpress.XtraReports.UI.XRLabel()
         Me.txtCantidadProducto_Saldo = New DevExpress.XtraReports.UI.XRLabel()

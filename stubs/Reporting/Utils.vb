@@ -1,0 +1,33 @@
+' Stand-in for DevExpress (DevExpress.Utils types the report layouts use), written from the callers
+' in src/: plain values that the designers set and the printing code reads.
+Namespace DevExpress.Utils
+
+    ''' <summary>A control's location inside its band or cell, in the report's units.</summary>
+    Public Structure PointFloat
+        Public Sub New(ByVal x As Single, ByVal y As Single)
+            Me.X = x
+            Me.Y = y
+        End Sub
+        Public Property X As Single
+        Public Property Y As Single
+    End Structure
+
+    Public Enum DefaultBoolean
+        [True]
+        [False]
+        [Default]
+    End Enum
+
+    Public Enum FormatType
+        None
+        Numeric
+        DateTime
+    End Enum
+
+    ''' <summary>Format of a pivot grid cell: FormatString is "f0" style or "{0:...}" style.</summary>
+    Public Class FormatInfo
+        Public Property FormatType As FormatType
+        Public Property FormatString As String = ""
+    End Class
+
+End Namespace
