@@ -108,9 +108,21 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         Private columncodigo_banco As Global.System.Data.DataColumn
         
+        Private columnbanco As Global.System.Data.DataColumn
+        
         Private columncuenta_banco As Global.System.Data.DataColumn
         
+        Private columnmoneda As Global.System.Data.DataColumn
+        
+        Private columnnumero_cheque As Global.System.Data.DataColumn
+        
+        Private columnbeneficiario As Global.System.Data.DataColumn
+        
+        Private columnimporte As Global.System.Data.DataColumn
+        
         Private columncodigo_estado As Global.System.Data.DataColumn
+        
+        Private columnestado As Global.System.Data.DataColumn
         
         Private columnfecha_emision As Global.System.Data.DataColumn
         
@@ -173,6 +185,14 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property bancoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbanco
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property cuenta_bancoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncuenta_banco
@@ -181,9 +201,49 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property monedaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmoneda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property numero_chequeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnumero_cheque
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property beneficiarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbeneficiario
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property importeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimporte
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property codigo_estadoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncodigo_estado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property estadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnestado
             End Get
         End Property
         
@@ -256,9 +316,9 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTB_CHEQUESRow(ByVal secuencia As String, ByVal codigo_banco As String, ByVal cuenta_banco As String, ByVal codigo_estado As String, ByVal fecha_emision As Date, ByVal fecha_firma As Date, ByVal fecha_entrega As Date, ByVal fecha_cobro As Date) As TB_CHEQUESRow
+        Public Overloads Function AddTB_CHEQUESRow(ByVal secuencia As String, ByVal codigo_banco As String, ByVal banco As String, ByVal cuenta_banco As String, ByVal moneda As String, ByVal numero_cheque As String, ByVal beneficiario As String, ByVal importe As Decimal, ByVal codigo_estado As String, ByVal estado As String, ByVal fecha_emision As Date, ByVal fecha_firma As Date, ByVal fecha_entrega As Date, ByVal fecha_cobro As Date) As TB_CHEQUESRow
             Dim rowTB_CHEQUESRow As TB_CHEQUESRow = CType(Me.NewRow,TB_CHEQUESRow)
-            Dim columnValuesArray() As Object = New Object() {secuencia, codigo_banco, cuenta_banco, codigo_estado, fecha_emision, fecha_firma, fecha_entrega, fecha_cobro}
+            Dim columnValuesArray() As Object = New Object() {secuencia, codigo_banco, banco, cuenta_banco, moneda, numero_cheque, beneficiario, importe, codigo_estado, estado, fecha_emision, fecha_firma, fecha_entrega, fecha_cobro}
             rowTB_CHEQUESRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTB_CHEQUESRow)
             Return rowTB_CHEQUESRow
@@ -283,8 +343,14 @@ Partial Public Class DT_Cuentas_Por_Pagar
         Friend Sub InitVars()
             Me.columnsecuencia = MyBase.Columns("secuencia")
             Me.columncodigo_banco = MyBase.Columns("codigo_banco")
+            Me.columnbanco = MyBase.Columns("banco")
             Me.columncuenta_banco = MyBase.Columns("cuenta_banco")
+            Me.columnmoneda = MyBase.Columns("moneda")
+            Me.columnnumero_cheque = MyBase.Columns("numero_cheque")
+            Me.columnbeneficiario = MyBase.Columns("beneficiario")
+            Me.columnimporte = MyBase.Columns("importe")
             Me.columncodigo_estado = MyBase.Columns("codigo_estado")
+            Me.columnestado = MyBase.Columns("estado")
             Me.columnfecha_emision = MyBase.Columns("fecha_emision")
             Me.columnfecha_firma = MyBase.Columns("fecha_firma")
             Me.columnfecha_entrega = MyBase.Columns("fecha_entrega")
@@ -298,10 +364,22 @@ Partial Public Class DT_Cuentas_Por_Pagar
             MyBase.Columns.Add(Me.columnsecuencia)
             Me.columncodigo_banco = New Global.System.Data.DataColumn("codigo_banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncodigo_banco)
+            Me.columnbanco = New Global.System.Data.DataColumn("banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbanco)
             Me.columncuenta_banco = New Global.System.Data.DataColumn("cuenta_banco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncuenta_banco)
+            Me.columnmoneda = New Global.System.Data.DataColumn("moneda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmoneda)
+            Me.columnnumero_cheque = New Global.System.Data.DataColumn("numero_cheque", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnumero_cheque)
+            Me.columnbeneficiario = New Global.System.Data.DataColumn("beneficiario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbeneficiario)
+            Me.columnimporte = New Global.System.Data.DataColumn("importe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimporte)
             Me.columncodigo_estado = New Global.System.Data.DataColumn("codigo_estado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncodigo_estado)
+            Me.columnestado = New Global.System.Data.DataColumn("estado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnestado)
             Me.columnfecha_emision = New Global.System.Data.DataColumn("fecha_emision", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfecha_emision)
             Me.columnfecha_firma = New Global.System.Data.DataColumn("fecha_firma", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
@@ -4369,6 +4447,21 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property banco() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.bancoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'banco' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.bancoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property cuenta_banco() As String
             Get
                 Try 
@@ -4384,6 +4477,66 @@ Partial Public Class DT_Cuentas_Por_Pagar
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property moneda() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.monedaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'moneda' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.monedaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property numero_cheque() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.numero_chequeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'numero_cheque' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.numero_chequeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property beneficiario() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.beneficiarioColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'beneficiario' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.beneficiarioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property importe() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.importeColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'importe' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.importeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property codigo_estado() As String
             Get
                 Try 
@@ -4394,6 +4547,21 @@ Partial Public Class DT_Cuentas_Por_Pagar
             End Get
             Set
                 Me(Me.tableTB_CHEQUES.codigo_estadoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property estado() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTB_CHEQUES.estadoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'estado' in table 'TB_CHEQUES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTB_CHEQUES.estadoColumn) = value
             End Set
         End Property
         

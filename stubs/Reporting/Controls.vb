@@ -125,7 +125,8 @@ Namespace DevExpress.XtraReports.UI
             End Get
         End Property
 
-        ''' <summary>Sum, Count, Avg, Min, Max, DMin of the values (Decimal for Sum and Avg). Null values
+        ''' <summary>Sum, Count, Avg, Min, Max, DMin of the values (Decimal for Sum and Avg; a text that
+        ''' is no number adds nothing). Null values
         ''' are skipped when IgnoreNullValues is set; otherwise they count as rows (Count, Avg) and as 0
         ''' for numbers. No value gives 0 for Sum and Count and DBNull for the others.</summary>
         Friend Function Compute(ByVal raw As IEnumerable(Of Object)) As Object
@@ -144,7 +145,8 @@ Namespace DevExpress.XtraReports.UI
                 Case SummaryFunc.Sum, SummaryFunc.Avg
                     Dim s As Decimal = 0
                     For Each v In vals
-                        If v IsNot Nothing Then s += Convert.ToDecimal(v)
+                        Dim d As Decimal
+                        If v IsNot Nothing AndAlso Decimal.TryParse(Convert.ToString(v), d) Then s += d
                     Next
                     If Func = SummaryFunc.Sum Then Return s
                     Return If(vals.Count = 0, CObj(DBNull.Value), s / vals.Count)

@@ -21,7 +21,8 @@ Namespace DevExpress.XtraReports.UI
     ''' one group of its whole outer group (of the whole report for the outermost).
     ''' New page: before a band with PageBreak BeforeBand (BeforeBandExceptFirstEntry: from its second
     ''' print on), and before a band that does not fit in what is left above the page footer (never
-    ''' with RollPaper). A band is not split: one taller than a page overflows it.
+    ''' with RollPaper). A band is not split: one taller than a page overflows it. KeepTogether and
+    ''' GroupUnion are not applied.
     ''' Text: a control with a "Text" binding (or with a running summary over a "[column]" text)
     ''' gets its Text from the row (or summary) before the band's BeforePrint, so handlers read and
     ''' may replace it; other texts print as they stand after BeforePrint, with "[column]" and
@@ -60,16 +61,6 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Friend Sub Run()
-            Dim saved = rpt.Printer
-            rpt.Printer = Me
-            Try
-                RunCore()
-            Finally
-                rpt.Printer = saved
-            End Try
-        End Sub
-
-        Private Sub RunCore()
             LoadRows()
             current = If(rows.Count > 0, 0, -1)
             Dim e As New PrintEventArgs()
@@ -400,6 +391,12 @@ Namespace DevExpress.XtraReports.UI
         Private Function ValueIn(ByVal c As XRControl, ByVal r As DataRow) As Object
             Dim b = c.DataBindings.Find("Text")
             If b IsNot Nothing AndAlso b.Parameter IsNot Nothing Then Return If(b.Parameter.Value, DBNull.Value)
+            ' A binding to another table of the DataSet than the report's shows that table's first row.
+            Dim m = If(b Is Nothing, "", If(b.DataMember, ""))
+            If m.Contains(".") AndAlso r IsNot Nothing AndAlso r.Table.DataSet IsNot Nothing Then
+                Dim otra = r.Table.DataSet.Tables(m.Substring(0, m.LastIndexOf("."c)))
+                If otra IsNot Nothing AndAlso otra IsNot r.Table Then Return If(otra.Rows.Count > 0, Cell(otra.Rows(0), ColumnOf(c)), DBNull.Value)
+            End If
             Return If(r Is Nothing, DBNull.Value, Cell(r, ColumnOf(c)))
         End Function
 
@@ -429,7 +426,7 @@ Namespace DevExpress.XtraReports.UI
                 Dim p = rpt.Parameters(name.Substring(11))
                 Return If(p Is Nothing, "", FormatValue(p.Value, ""))
             End If
-            Return FormatValue(CurrentValue(name), "")
+            Return FormatValue(If(CurrentRow() Is Nothing, Nothing, Cell(CurrentRow(), name)), "")
         End Function
 
         Private Function ScopeRows(ByVal running As SummaryRunning, ByVal b As Band) As IEnumerable(Of DataRow)
@@ -446,11 +443,6 @@ Namespace DevExpress.XtraReports.UI
             End Select
             If TypeOf b Is ReportHeaderBand OrElse TypeOf b Is GroupHeaderBand Then Return rows
             Return rows.Take(upto)
-        End Function
-
-        Friend Function CurrentValue(ByVal column As String) As Object
-            Dim r = CurrentRow()
-            Return If(r Is Nothing, Nothing, Cell(r, column))
         End Function
 
         ''' <summary>A column's value in a row (column found by name, any case); DBNull when missing.</summary>

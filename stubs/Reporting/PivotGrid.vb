@@ -117,7 +117,8 @@ Namespace DevExpress.XtraReports.UI
                             Dim s As Decimal = 0
                             For Each x In hits
                                 Dim v = ReportPrinter.Cell(x, d.FieldName)
-                                If Not IsDBNull(v) Then s += Convert.ToDecimal(v)
+                                Dim num As Decimal
+                                If Not IsDBNull(v) AndAlso Decimal.TryParse(Convert.ToString(v), num) Then s += num
                             Next
                             Return ReportPrinter.FormatValue(s, d.CellFormat.FormatString)
                         End Function
@@ -149,7 +150,7 @@ Namespace DevExpress.XtraReports.UI
                 Return Compare(a, b) = 0
             End Function
             Public Overloads Function GetHashCode(ByVal k As Object()) As Integer Implements IEqualityComparer(Of Object()).GetHashCode
-                Return k.Aggregate(17, Function(h, v) h * 31 + If(v Is Nothing, 0, v.GetHashCode()))
+                Return k.Aggregate(17, Function(h, v) ((h << 5) Or (h >> 27 And 31)) Xor If(v Is Nothing, 0, v.GetHashCode()))
             End Function
             Public Function Compare(ByVal a As Object(), ByVal b As Object()) As Integer Implements IComparer(Of Object()).Compare
                 For i = 0 To Math.Min(a.Length, b.Length) - 1

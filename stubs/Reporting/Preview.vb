@@ -62,7 +62,7 @@ Namespace DevExpress.XtraReports.UI
                 If it.IsLine Then
                     g.DrawLine(Pens.Black, rc.Left, rc.Top + rc.Height / 2, rc.Right, rc.Top + rc.Height / 2)
                 ElseIf Not String.IsNullOrEmpty(it.Text) Then
-                    Using sf As New StringFormat()
+                    Using sf As New StringFormat(If(it.Text.Contains(vbLf), 0, StringFormatFlags.NoWrap Or StringFormatFlags.NoClip))
                         Dim a = CInt(it.Alignment)
                         sf.Alignment = CType(a Mod 3, StringAlignment)
                         sf.LineAlignment = If(a < 3, StringAlignment.Near, StringAlignment.Center)

@@ -51,7 +51,6 @@ Namespace DevExpress.XtraReports.UI
 
         Private _pageHeight, _pageWidth As Integer
         Private _pages As New List(Of PrintedPage)
-        Friend Printer As ReportPrinter
 
         Public Sub New()
             Bands = New XRControlCollection(Of Band)(Me)
@@ -122,15 +121,9 @@ Namespace DevExpress.XtraReports.UI
             _pages = p.Pages
         End Sub
 
-        ''' <summary>Value of a column of the row now printing (Nothing outside printing or when the
-        ''' column is missing).</summary>
-        Public Function GetCurrentColumnValue(ByVal columnName As String) As Object
-            If Printer Is Nothing Then Return Nothing
-            Return Printer.CurrentValue(columnName)
-        End Function
-
         ''' <summary>Prints the report again and writes its text: one line per printed band, holding the
-        ''' texts of the band's controls from left to right (a table's cells, a cell's own controls),
+        ''' texts of the band's controls from left to right (by left edge, then top; a table's cells,
+        ''' a cell's own controls; a hidden or cancelled control is left out, an empty one kept),
         ''' separated by a tab (PrintedPage.ExportSeparator); a pivot grid or subreport in the band
         ''' adds its own lines after the band's line, and a band with nothing to say writes no line.
         ''' A line holding only a form feed (ChrW(12)) separates two pages. Lines end with CR LF;
@@ -160,14 +153,6 @@ Namespace DevExpress.XtraReports.UI
             CreateDocument()
             Dim f As New ReportPreviewForm(Me)
             f.Show()
-        End Sub
-
-        ''' <summary>As ShowPreview, but waits until the window is closed.</summary>
-        Public Sub ShowPreviewDialog()
-            CreateDocument()
-            Using f As New ReportPreviewForm(Me)
-                f.ShowDialog()
-            End Using
         End Sub
 
     End Class
