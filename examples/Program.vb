@@ -6,7 +6,7 @@ Imports System.IO
 ''' into the report's own DataSet, sets name=value report parameters and shows the preview, or
 ''' writes the printed text to a file when --out is given. Rpt_Cheques_Edit opens the screen.
 ''' </summary>
-Module Program
+Public Module Program
 
     Function Main(ByVal args As String()) As Integer
         If args.Length = 0 Then
