@@ -8,7 +8,7 @@ Imports TelviZo.BusinessEntities
 ''' The cheque screen on the PostgreSQL database that .ci/postgres starts: rows put in by the test,
 ''' the screen opened, filters chosen, Imprimir pressed, and the cheques read from the preview.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA), NonParallelizable>
+<TestFixture>
 Public Class ChequesTests
 
     Private Shared ReadOnly Conexion As String = If(Environment.GetEnvironmentVariable("REPORTES_CONEXION"), "Server=127.0.0.1;Database=reportes;User ID=reportes;Password=reportes")

@@ -6,7 +6,7 @@ Imports System.Threading
 ''' The rules that the reports' own code holds: the detraction percentages of
 ''' Rpt_Documentos_Detraccion and the balances of the SUNAT 13.1 valued inventory.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class ReglasTests
 
     <SetUp>

@@ -7,7 +7,7 @@ Imports System.Threading
 ''' data file from examples/data and --out), then the printed text read back: one line per printed
 ''' band, the controls' texts separated by tabs, a form feed line between pages.
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class ReportTests
 
     <SetUp>
