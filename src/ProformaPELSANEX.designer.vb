@@ -181,7 +181,7 @@ Partial Class ProformaPELSANEX
         Me.XrTableCell12.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0}"
         XrSummary11.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.None
         Me.XrTableCell12.Summary = XrSummary11
         Me.XrTableCell12.Text = "XrTableCell12"
         Me.XrTableCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

@@ -527,7 +527,7 @@ Partial Class RPTVentaMayorista
         '
         'XrTableCell32
         '
-        Me.XrTableCell32.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VentaMayorista.importe_saldo")})
+        Me.XrTableCell32.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VentaMayorista.importe_cargo")})
         Me.XrTableCell32.Dpi = 254.0!
         Me.XrTableCell32.Name = "XrTableCell32"
         XrSummary3.FormatString = "{0:#,0.00}"
@@ -537,7 +537,7 @@ Partial Class RPTVentaMayorista
         '
         'XrTableCell33
         '
-        Me.XrTableCell33.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VentaMayorista.importe_total")})
+        Me.XrTableCell33.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VentaMayorista.importe_saldo")})
         Me.XrTableCell33.Dpi = 254.0!
         Me.XrTableCell33.Name = "XrTableCell33"
         XrSummary4.FormatString = "{0:#,0.00}"

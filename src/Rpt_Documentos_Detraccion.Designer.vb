@@ -1312,7 +1312,7 @@ Partial Class Rpt_Documentos_Detraccion
         XrSummary50.FormatString = "{0:n}"
         XrSummary50.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary50.IgnoreNullValues = True
-        XrSummary50.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary50.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel47.Summary = XrSummary50
         Me.XrLabel47.Text = "XrLabel47"
         Me.XrLabel47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1336,7 +1336,7 @@ Partial Class Rpt_Documentos_Detraccion
         XrSummary51.FormatString = "{0:n}"
         XrSummary51.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary51.IgnoreNullValues = True
-        XrSummary51.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary51.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtTotalSolesGeneral.Summary = XrSummary51
         Me.txtTotalSolesGeneral.Text = "[total_soles]"
         Me.txtTotalSolesGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1380,7 +1380,7 @@ Partial Class Rpt_Documentos_Detraccion
         XrSummary53.FormatString = "{0:n}"
         XrSummary53.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary53.IgnoreNullValues = True
-        XrSummary53.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary53.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtDetracDolaresGeneral.Summary = XrSummary53
         Me.txtDetracDolaresGeneral.Text = "[detraccion_dolares]"
         Me.txtDetracDolaresGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1403,7 +1403,7 @@ Partial Class Rpt_Documentos_Detraccion
         XrSummary54.FormatString = "{0:n}"
         XrSummary54.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary54.IgnoreNullValues = True
-        XrSummary54.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary54.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtDetracSolesGeneral.Summary = XrSummary54
         Me.txtDetracSolesGeneral.Text = "[detraccion_soles]"
         Me.txtDetracSolesGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1464,7 +1464,7 @@ Partial Class Rpt_Documentos_Detraccion
         XrSummary57.FormatString = "{0:n}"
         XrSummary57.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary57.IgnoreNullValues = True
-        XrSummary57.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary57.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtTotalDolaresGeneral.Summary = XrSummary57
         Me.txtTotalDolaresGeneral.Text = "[total_dolares]"
         Me.txtTotalDolaresGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -49,17 +49,19 @@ Public Class ReportTests
         Dim lineas As String() = Imprimir("rptResumenVentas")
         Linea(lineas, "05/03/2026", "FAC", "F001-101", "Cliente Uno", "100.00", "18.00", "118.00")
         Linea(lineas, "12/03/2026", "BOL", "B001-7", "Cliente Dos", "50.00", "9.00", "59.00")
+        Assert.That(lineas(0), Does.Match("Desde :.*01/03/2026.*Hasta :.*31/03/2026"))
         Assert.That(lineas.Last(), Does.EndWith(vbTab & "177.00"))
     End Sub
 
     <Test>
     Public Sub Venta_mayorista_prints_subtotals_per_customer()
+        ' Footer: units, then the sums of the Neto, Cargo and Total columns.
         Dim lineas As String() = Imprimir("RPTVentaMayorista")
         Dim i As Integer = Array.IndexOf(lineas, Linea(lineas, "Cliente:", "Bodega Central"))
         Assert.That(lineas(i + 1), Does.StartWith("30 dias" & vbTab & "F001-201"))
-        Assert.That(lineas(i + 3).Split(ControlChars.Tab).Where(Function(t) t <> ""), [Is].EqualTo({"15", "1,500.00", "900.00", "1,500.00"}))
+        Assert.That(lineas(i + 3).Split(ControlChars.Tab).Where(Function(t) t <> ""), [Is].EqualTo({"15", "1,500.00", "23.00", "900.00"}))
         i = Array.IndexOf(lineas, Linea(lineas, "Cliente:", "Minimarket Sol"))
-        Assert.That(lineas(i + 2).Split(ControlChars.Tab).Where(Function(t) t <> ""), [Is].EqualTo({"2", "200.00", "200.00", "200.00"}))
+        Assert.That(lineas(i + 2).Split(ControlChars.Tab).Where(Function(t) t <> ""), [Is].EqualTo({"2", "200.00", "0.00", "200.00"}))
     End Sub
 
     <Test>
@@ -77,7 +79,7 @@ Public Class ReportTests
         Dim lineas As String() = Imprimir("ProformaPELSANEX")
         Assert.That(Linea(lineas, "Estimado Proveedor"), Does.Contain("SOLICITUD DE PROFORMA").And.Contain("PF-9"))
         Linea(lineas, "SOL-4", "1", "M-10", "Tela drill", "120", "MT")
-        Linea(lineas, "SOL-4", "2", "M-11", "Hilo")
+        Linea(lineas, "SOL-4", "2", "M-11", "Hilo", "30", "UND")
         Assert.That(lineas, Has.Some.Contains("compras@example.com"))
     End Sub
 
