@@ -72,12 +72,13 @@ Public Class ChequesTests
             Thread.Sleep(20)
         Loop While pantalla.BackgroundWorker1.IsBusy AndAlso Date.Now < limite
         Application.DoEvents()
-        Dim vista As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) TypeOf f.Tag Is DevExpress.XtraReports.UI.XtraReport)
+        Dim vista As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "ReportPreviewForm")
         If vista Is Nothing Then Return Nothing
-        Using ms As New MemoryStream()
-            CType(vista.Tag, DevExpress.XtraReports.UI.XtraReport).ExportToText(ms)
-            Return Text.Encoding.UTF8.GetString(ms.ToArray())
-        End Using
+        ' The report that the preview window shows, kept in its private field.
+        Dim reporte = CType(vista.GetType().GetField("report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(vista), DevExpress.XtraReports.UI.XtraReport)
+        Dim salida As String = Path.GetTempFileName()
+        reporte.ExportToText(salida)
+        Return File.ReadAllText(salida)
     End Function
 
     Private Shared Function Cheques(ByVal texto As String) As String()
@@ -87,9 +88,9 @@ Public Class ChequesTests
     <Test>
     Public Sub Accounts_come_from_the_database_and_one_account_lists_its_cheques_with_the_summary()
         Abrir()
-        Dim cuentas As DataTable = CType(pantalla.cbBancoCuenta.Properties.DataSource, DataTable)
+        Dim cuentas As DataTable = CType(pantalla.cbBancoCuenta.DataSource, DataTable)
         Assert.That(cuentas.Rows.Count, [Is].EqualTo(2))
-        pantalla.cbBancoCuenta.EditValue = cuentas.Select("cuenta_banco = '222'")(0)("indice")
+        pantalla.cbBancoCuenta.SelectedValue = cuentas.Select("cuenta_banco = '222'")(0)("indice")
         Dim texto As String = Imprimir()
         Assert.That(Cheques(texto), [Is].EqualTo({"CHQ-ENT", "CHQ-COB"}))
         Assert.That(texto, Does.Contain("Total cuenta" & vbTab & "700.00"))
@@ -108,7 +109,7 @@ Public Class ChequesTests
     <TestCase("chCobrado", "CHQ-COB")>
     Public Sub Each_status_box_lists_the_cheques_in_that_status(ByVal caja As String, ByVal esperado As String)
         Abrir()
-        pantalla.XtraTabControl1.SelectedTabPage = pantalla.XtraTabPage1
+        pantalla.XtraTabControl1.SelectedTab = pantalla.XtraTabPage1
         CType(pantalla.Controls.Find(caja, True)(0), CheckBox).Checked = True
         Assert.That(Cheques(Imprimir()), [Is].EqualTo({esperado}))
     End Sub
@@ -128,7 +129,7 @@ Public Class ChequesTests
     <TestCase("28", "CHQ-COB")>
     Public Sub Each_date_kind_bounds_its_own_date_column(ByVal tipo As String, ByVal esperado As String)
         Abrir()
-        pantalla.XtraTabControl1.SelectedTabPage = pantalla.XtraTabPage2
+        pantalla.XtraTabControl1.SelectedTab = pantalla.XtraTabPage2
         pantalla.rg.EditValue = tipo
         pantalla.deFechaInicio.EditValue = #3/1/2026#
         pantalla.deFechaFin.EditValue = #3/8/2026#
@@ -138,11 +139,11 @@ Public Class ChequesTests
     <Test>
     Public Sub Imprimir_shows_only_with_write_access()
         Abrir()
-        Assert.That(pantalla.btnImprimir.Visibility, [Is].EqualTo(DevExpress.XtraBars.BarItemVisibility.Always))
+        Assert.That(pantalla.btnImprimir.Available, [Is].True)
         pantalla.Close()
         Ejecutar("DELETE FROM usuario_acceso")
         Abrir()
-        Assert.That(pantalla.btnImprimir.Visibility, [Is].EqualTo(DevExpress.XtraBars.BarItemVisibility.Never))
+        Assert.That(pantalla.btnImprimir.Available, [Is].False)
     End Sub
 
     <Test>
@@ -150,9 +151,8 @@ Public Class ChequesTests
         Abrir()
         General.Conexion = Conexion.Replace("Database=reportes", "Database=no_existe")
         Assert.That(Imprimir(), [Is].Null)
-        Dim alerta As DevExpress.XtraBars.Alerter.AlertInfo = pantalla.AlertControl1.ShownAlerts.Last()
-        Assert.That(alerta.Caption, [Is].EqualTo("Error"))
-        Assert.That(alerta.HotText, Does.Contain("no_existe"))
+        Dim alerta As Form = Application.OpenForms.OfType(Of Form)().Last(Function(f) f.Text = "Error")
+        Assert.That(alerta.Controls.OfType(Of Label)().Select(Function(l) l.Text), Has.Some.Contains("no_existe"))
         Assert.That(pantalla.btnImprimir.Enabled, [Is].True)
     End Sub
 

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress (DevExpress.XtraBars and .Alerter), written from the callers: a bar is a
-' ToolStrip in a docked panel, its items are ToolStrip items that raise ItemClick, and an alert is a
+' ToolStrip in a docked panel, its buttons are ToolStrip buttons that raise ItemClick, and an alert is a
 ' small window that closes itself.
 Imports System.ComponentModel
 Imports DevExpress.XtraEditors.Repository
@@ -9,18 +9,10 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always
         Never
-        OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-
-        Public Sub New(item As ToolStripItem)
-            Me.Item = item
-        End Sub
-
-        Public ReadOnly Property Item As ToolStripItem
     End Class
 
     ''' <summary>Holds the form's bars, its controller and the editors' settings.</summary>
@@ -60,7 +52,6 @@ Namespace DevExpress.XtraBars
     ''' <summary>A button with its caption under the glyph. PerformClick raises ItemClick.</summary>
     Public Class BarLargeButtonItem
         Inherits ToolStripButton
-        Private visibilityValue As BarItemVisibility
 
         Public Sub New()
             TextImageRelation = Windows.Forms.TextImageRelation.ImageAboveText
@@ -68,81 +59,39 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick(sender As Object, e As ItemClickEventArgs)
 
-        ''' <summary>Never and OnlyInCustomizing take the button off the bar.</summary>
-        Public Property Visibility As BarItemVisibility
-            Get
-                Return visibilityValue
-            End Get
+        ''' <summary>Never takes the button off the bar.</summary>
+        Public WriteOnly Property Visibility As BarItemVisibility
             Set(value As BarItemVisibility)
-                visibilityValue = value
-                Available = value = BarItemVisibility.Always OrElse value = BarItemVisibility.OnlyInRuntime
+                Available = value = BarItemVisibility.Always
             End Set
         End Property
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs())
         End Sub
     End Class
 
     Public Class BarStaticItem
         Inherits ToolStripLabel
-        Private visibilityValue As BarItemVisibility
-
-        Public Event ItemClick(sender As Object, e As ItemClickEventArgs)
-
-        Public Property Visibility As BarItemVisibility
-            Get
-                Return visibilityValue
-            End Get
-            Set(value As BarItemVisibility)
-                visibilityValue = value
-                Available = value = BarItemVisibility.Always OrElse value = BarItemVisibility.OnlyInRuntime
-            End Set
-        End Property
-
-        Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
-        End Sub
     End Class
 
 End Namespace
 
 Namespace DevExpress.XtraBars.Alerter
 
-    ''' <summary>One message that an AlertControl has shown.</summary>
-    Public Class AlertInfo
-        Public Sub New(caption As String, text As String, hotText As String, image As Image)
-            Me.Caption = caption
-            Me.Text = text
-            Me.HotText = hotText
-            Me.Image = image
-        End Sub
-
-        Public ReadOnly Property Caption As String
-        Public ReadOnly Property Text As String
-        Public ReadOnly Property HotText As String
-        Public ReadOnly Property Image As Image
-    End Class
-
     ''' <summary>Show opens a small window at the bottom right of the screen, without waiting; it closes
-    ''' itself after seven seconds. ShownAlerts lists every message shown, oldest first.</summary>
+    ''' itself after seven seconds.</summary>
     Public Class AlertControl
         Inherits Component
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
 
-        Public ReadOnly Property ShownAlerts As New List(Of AlertInfo)
         Private Const CloseAfter As Integer = 7000
 
         Public Sub Show(owner As Form, caption As String, text As String, hotText As String, image As Image)
-            ShownAlerts.Add(New AlertInfo(caption, text, hotText, image))
             Dim window As New Form With {.Text = caption, .FormBorderStyle = FormBorderStyle.FixedToolWindow,
                 .ShowInTaskbar = False, .TopMost = True, .StartPosition = FormStartPosition.Manual,
                 .ClientSize = New Size(320, 90)}

@@ -11,39 +11,28 @@ Namespace DevExpress.XtraEditors
 
     Public Enum LabelAutoSizeMode
         [Default]
-        None
-        Horizontal
-        Vertical
     End Enum
 
     Public Enum ImageAlignToText
         None
-        LeftCenter
-        TopCenter
     End Enum
 
     Public Enum LineLocation
         [Default]
-        Top
-        Center
-        Bottom
     End Enum
 
     Public Enum LabelLineOrientation
         [Default]
-        Horizontal
-        Vertical
     End Enum
 
     Public Class XtraForm
         Inherits Form
     End Class
 
-    ''' <summary>Unless AutoSizeMode is None the label takes the size of its text, so a size measured
-    ''' with other fonts does not cut the text off.</summary>
+    ''' <summary>The label takes the size of its text (AutoSizeMode Default), so a size measured with
+    ''' other fonts does not cut the text off.</summary>
     Public Class LabelControl
         Inherits Label
-        Private autoSizeModeValue As LabelAutoSizeMode
 
         Public Sub New()
             Appearance = New AppearanceObject(Me)
@@ -53,24 +42,11 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public Property ToolTipIconType As ToolTipIconType
-
         Public Property AutoSizeMode As LabelAutoSizeMode
-            Get
-                Return autoSizeModeValue
-            End Get
-            Set(value As LabelAutoSizeMode)
-                autoSizeModeValue = value
-                FitText()
-            End Set
-        End Property
 
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
-            If autoSizeModeValue <> LabelAutoSizeMode.None Then
-                Dim fit = GetPreferredSize(Drawing.Size.Empty)
-                width = fit.Width
-                height = fit.Height
-            End If
-            MyBase.SetBoundsCore(x, y, width, height, specified)
+            Dim fit = GetPreferredSize(Drawing.Size.Empty)
+            MyBase.SetBoundsCore(x, y, fit.Width, fit.Height, specified)
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -84,7 +60,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub FitText()
-            If autoSizeModeValue <> LabelAutoSizeMode.None Then Size = GetPreferredSize(Drawing.Size.Empty)
+            Size = GetPreferredSize(Drawing.Size.Empty)
         End Sub
 
         Public Property ImageAlignToText As ImageAlignToText
@@ -146,20 +122,11 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Properties As RepositoryItemLookUpEdit
 
-        Public Property EditValue As Object
+        Public ReadOnly Property EditValue As Object
             Get
                 If SelectedIndex < 0 Then Return Nothing
                 Return SelectedValue
             End Get
-            Set(v As Object)
-                If v Is Nothing OrElse IsDBNull(v) Then
-                    ' A bound list moves back to its current row on the first -1; the second clears it.
-                    SelectedIndex = -1
-                    SelectedIndex = -1
-                Else
-                    SelectedValue = v
-                End If
-            End Set
         End Property
     End Class
 
@@ -228,10 +195,7 @@ Namespace DevExpress.XtraEditors
         Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public Property ToolTipIconType As ToolTipIconType
 
-        Public Property EditValue As Object
-            Get
-                Return Image
-            End Get
+        Public WriteOnly Property EditValue As Object
             Set(v As Object)
                 Image = TryCast(v, Image)
             End Set
@@ -244,25 +208,18 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum BorderStyles
         [Default]
-        NoBorder
-        Simple
     End Enum
 
     Public Enum EditValueChangedFiringMode
         [Default]
-        Buffered
     End Enum
 
     Public Enum PictureSizeMode
-        Clip
-        Stretch
         Zoom
     End Enum
 
     Public Enum PictureStoreMode
         [Default]
-        Image
-        ByteArray
     End Enum
 
     Public Class RadioGroupItem
@@ -271,11 +228,11 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Description = description
         End Sub
 
-        Public Property Value As Object
-        Public Property Description As String
+        Friend ReadOnly Property Value As Object
+        Friend ReadOnly Property Description As String
     End Class
 
-    ''' <summary>Every change rebuilds the owner's radio buttons.</summary>
+    ''' <summary>Each item added rebuilds the owner's radio buttons.</summary>
     Public Class RadioGroupItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of RadioGroupItem)
         Private ReadOnly owner As RadioGroup
@@ -294,21 +251,6 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.InsertItem(index, item)
             owner.BuildButtons()
         End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As RadioGroupItem)
-            MyBase.SetItem(index, item)
-            owner.BuildButtons()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            owner.BuildButtons()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            owner.BuildButtons()
-        End Sub
     End Class
 
 End Namespace
@@ -317,8 +259,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Enum ExportMode
         [Default]
-        Value
-        DisplayText
     End Enum
 
     ''' <summary>An editor's settings; the designers wrap their changes in BeginInit/EndInit.</summary>
@@ -350,29 +290,20 @@ Namespace DevExpress.XtraEditors.Repository
             Me.owner = owner
         End Sub
 
-        Public Property DisplayMember As String
-            Get
-                Return owner.DisplayMember
-            End Get
+        Public WriteOnly Property DisplayMember As String
             Set(value As String)
                 owner.DisplayMember = value
             End Set
         End Property
 
-        Public Property ValueMember As String
-            Get
-                Return owner.ValueMember
-            End Get
+        Public WriteOnly Property ValueMember As String
             Set(value As String)
                 owner.ValueMember = value
             End Set
         End Property
 
         ''' <summary>A new list starts with no row chosen.</summary>
-        Public Property DataSource As Object
-            Get
-                Return owner.DataSource
-            End Get
+        Public WriteOnly Property DataSource As Object
             Set(value As Object)
                 owner.DataSource = value
                 owner.SelectedIndex = -1
@@ -394,7 +325,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemPictureEdit
         Inherits RepositoryItem
         Private ReadOnly owner As PictureBox
-        Private sizeModeValue As PictureSizeMode
 
         Friend Sub New(owner As PictureBox)
             Me.owner = owner
@@ -412,17 +342,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PictureAlignment As ContentAlignment
         Public Property PictureStoreMode As PictureStoreMode
 
-        Public Property SizeMode As PictureSizeMode
-            Get
-                Return sizeModeValue
-            End Get
+        ''' <summary>Zoom, the only mode, fits the picture in the box.</summary>
+        Public WriteOnly Property SizeMode As PictureSizeMode
             Set(value As PictureSizeMode)
-                sizeModeValue = value
-                Select Case value
-                    Case PictureSizeMode.Stretch : owner.SizeMode = PictureBoxSizeMode.StretchImage
-                    Case PictureSizeMode.Zoom : owner.SizeMode = PictureBoxSizeMode.Zoom
-                    Case Else : owner.SizeMode = PictureBoxSizeMode.Normal
-                End Select
+                owner.SizeMode = PictureBoxSizeMode.Zoom
             End Set
         End Property
     End Class

@@ -7,13 +7,10 @@ Namespace DevExpress.XtraTab
     Public Class XtraTabControl
         Inherits TabControl
 
-        Public Property SelectedTabPage As XtraTabPage
+        Public ReadOnly Property SelectedTabPage As XtraTabPage
             Get
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
-            Set(value As XtraTabPage)
-                SelectedTab = value
-            End Set
         End Property
     End Class
 

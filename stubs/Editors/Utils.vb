@@ -7,44 +7,26 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default]
-        Near
-        Center
-        Far
     End Enum
 
     Public Enum VertAlignment
         [Default]
-        Top
-        Center
-        Bottom
     End Enum
 
     Public Enum WordWrap
         [Default]
-        Wrap
-        NoWrap
     End Enum
 
     Public Enum Trimming
         [Default]
-        None
-        Character
-        Word
-        EllipsisCharacter
-        EllipsisWord
     End Enum
 
     Public Enum HKeyPrefix
         [Default]
-        None
-        Show
-        Hide
     End Enum
 
     Public Enum ToolTipIconType
         None
-        Information
-        Warning
     End Enum
 
     Public Class TextOptions
@@ -61,13 +43,12 @@ Namespace DevExpress.Utils
 
     Public Class AppearanceObject
         Private ReadOnly owner As Control
-        Private fontValue As Font
 
-        Public Sub New()
+        Friend Sub New()
         End Sub
 
         ''' <summary>An appearance of a control: its Font is the control's font.</summary>
-        Public Sub New(owner As Control)
+        Friend Sub New(owner As Control)
             Me.owner = owner
         End Sub
 
@@ -76,13 +57,8 @@ Namespace DevExpress.Utils
         Public Property GradientMode As LinearGradientMode
         Public Property ImageAlign As ContentAlignment
 
-        Public Property Font As Font
-            Get
-                If owner IsNot Nothing Then Return owner.Font
-                Return fontValue
-            End Get
+        Public WriteOnly Property Font As Font
             Set(value As Font)
-                fontValue = value
                 If owner IsNot Nothing Then owner.Font = value
             End Set
         End Property
@@ -93,13 +69,11 @@ End Namespace
 Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
-        Flat
-        Style3D
         Skin
     End Enum
 
     Public Class UserLookAndFeel
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
+        Public Property Style As LookAndFeelStyle
     End Class
 
 End Namespace

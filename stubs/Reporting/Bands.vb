@@ -18,7 +18,6 @@ Namespace DevExpress.XtraReports.UI
     Public Enum XRColumnSortOrder
         None
         Ascending
-        Descending
     End Enum
 
     Public Enum GroupUnion
@@ -37,14 +36,12 @@ Namespace DevExpress.XtraReports.UI
 
     ''' <summary>A grouping or sorting column of a group header or of the detail band.</summary>
     Public Class GroupField
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal fieldName As String, ByVal sortOrder As XRColumnSortOrder)
             Me.FieldName = fieldName
             Me.SortOrder = sortOrder
         End Sub
-        Public Property FieldName As String = ""
-        Public Property SortOrder As XRColumnSortOrder = XRColumnSortOrder.Ascending
+        Friend ReadOnly Property FieldName As String
+        Friend ReadOnly Property SortOrder As XRColumnSortOrder
     End Class
 
     Public Class GroupFieldCollection

@@ -10,11 +10,7 @@ Imports DevExpress.XtraPrinting
 Namespace DevExpress.XtraReports.UI
 
     Public Enum SummaryFunc
-        Avg
-        Count
         Sum
-        Min
-        Max
         DMin
         Custom
     End Enum
@@ -27,13 +23,10 @@ Namespace DevExpress.XtraReports.UI
     End Enum
 
     Public Enum LineDirection
-        Horizontal
-        Vertical
         Slant
     End Enum
 
     Public Enum VerticalAnchorStyles
-        None
         Top
     End Enum
 
@@ -43,7 +36,6 @@ Namespace DevExpress.XtraReports.UI
     End Enum
 
     Public Enum WinControlImageType
-        Bitmap
         Metafile
     End Enum
 
@@ -77,7 +69,6 @@ Namespace DevExpress.XtraReports.UI
         End Sub
         Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formatString As String)
             Me.PropertyName = propertyName
-            Me.DataSource = dataSource
             Me.DataMember = dataMember
             Me.FormatString = formatString
         End Sub
@@ -86,11 +77,10 @@ Namespace DevExpress.XtraReports.UI
             Me.New(propertyName, Nothing, "", formatString)
             Me.Parameter = parameter
         End Sub
-        Public Property Parameter As Global.DevExpress.XtraReports.Parameters.Parameter
-        Public Property PropertyName As String
-        Public Property DataSource As Object
-        Public Property DataMember As String
-        Public Property FormatString As String
+        Friend Property Parameter As Global.DevExpress.XtraReports.Parameters.Parameter
+        Friend Property PropertyName As String
+        Friend Property DataMember As String
+        Friend Property FormatString As String
     End Class
 
     Public Class XRBindingCollection
@@ -118,55 +108,22 @@ Namespace DevExpress.XtraReports.UI
             Return Result
         End Function
 
-        ''' <summary>True when the summary, not the binding, gives the printed value.</summary>
+        ''' <summary>True when the summary, not the binding, gives the printed value: a running Sum,
+        ''' the only function that the reports run.</summary>
         Friend ReadOnly Property Active As Boolean
             Get
-                Return Running <> SummaryRunning.None AndAlso Func <> SummaryFunc.Custom
+                Return Running <> SummaryRunning.None AndAlso Func = SummaryFunc.Sum
             End Get
         End Property
 
-        ''' <summary>Sum, Count, Avg, Min, Max, DMin of the values (Decimal for Sum and Avg; a text that
-        ''' is no number adds nothing). Null values
-        ''' are skipped when IgnoreNullValues is set; otherwise they count as rows (Count, Avg) and as 0
-        ''' for numbers. No value gives 0 for Sum and Count and DBNull for the others.</summary>
+        ''' <summary>Sum of the values as a Decimal; a null, or a text that is no number, adds nothing.</summary>
         Friend Function Compute(ByVal raw As IEnumerable(Of Object)) As Object
-            Dim vals As New List(Of Object)
+            Dim s As Decimal = 0
             For Each v In raw
-                If v Is Nothing OrElse IsDBNull(v) Then
-                    If Not IgnoreNullValues Then vals.Add(Nothing)
-                Else
-                    vals.Add(v)
-                End If
+                Dim d As Decimal
+                If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Decimal.TryParse(Convert.ToString(v), d) Then s += d
             Next
-            Dim numeric = vals.Any(Function(v) v IsNot Nothing AndAlso IsNumeric(v) AndAlso Not TypeOf v Is String)
-            Select Case Func
-                Case SummaryFunc.Count
-                    Return vals.Count
-                Case SummaryFunc.Sum, SummaryFunc.Avg
-                    Dim s As Decimal = 0
-                    For Each v In vals
-                        Dim d As Decimal
-                        If v IsNot Nothing AndAlso Decimal.TryParse(Convert.ToString(v), d) Then s += d
-                    Next
-                    If Func = SummaryFunc.Sum Then Return s
-                    Return If(vals.Count = 0, CObj(DBNull.Value), s / vals.Count)
-                Case SummaryFunc.Min, SummaryFunc.Max, SummaryFunc.DMin
-                    Dim best As Object = Nothing
-                    For Each v In vals
-                        If v Is Nothing Then
-                            If Not numeric Then Continue For
-                            v = 0D
-                        End If
-                        If best Is Nothing Then
-                            best = v
-                        Else
-                            Dim c = If(numeric, Decimal.Compare(Convert.ToDecimal(v), Convert.ToDecimal(best)), Comparer.Default.Compare(v, best))
-                            If (Func = SummaryFunc.Max AndAlso c > 0) OrElse (Func <> SummaryFunc.Max AndAlso c < 0) Then best = v
-                        End If
-                    Next
-                    Return If(best, DBNull.Value)
-            End Select
-            Return DBNull.Value
+            Return s
         End Function
     End Class
 
@@ -208,7 +165,7 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property StylePriority As New StylePriority
         Public ReadOnly Property DataBindings As New XRBindingCollection
         Public ReadOnly Property Controls As XRControlCollection(Of XRControl)
-        Public Property Parent As XRControl
+        Friend Property Parent As XRControl
         ''' <summary>The "[column]" a running-summary label sums, kept from its first Text.</summary>
         Friend SummaryColumn As String
 
@@ -276,8 +233,8 @@ Namespace DevExpress.XtraReports.UI
         Public Property LineWidth As Integer = 1
     End Class
 
-    ''' <summary>Prints the page number ("{0}"), page of total ("{0} / {1}", the default) or the
-    ''' date and time, through Format when set.</summary>
+    ''' <summary>Prints the page of total ("{0} / {1}", the default) or the date and time, through
+    ''' Format when set.</summary>
     Public Class XRPageInfo
         Inherits XRControl
         Public Property PageInfo As PageInfo = PageInfo.NumberOfTotal

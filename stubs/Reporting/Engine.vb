@@ -101,8 +101,6 @@ Namespace DevExpress.XtraReports.UI
         Private Function PageInfoText(ByVal c As XRPageInfo, ByVal number As Integer, ByVal total As Integer) As String
             Dim fmt = c.Format
             Select Case c.PageInfo
-                Case PageInfo.Number
-                    Return String.Format(If(fmt = "", "{0}", fmt), number, total)
                 Case PageInfo.NumberOfTotal
                     Return String.Format(If(fmt = "", "{0} / {1}", fmt), number, total)
                 Case PageInfo.DateTime
@@ -145,12 +143,7 @@ Namespace DevExpress.XtraReports.UI
             For Each g In sortBy.Where(Function(x) x.SortOrder <> XRColumnSortOrder.None)
                 Dim name = g.FieldName
                 Dim key As Func(Of DataRow, Object) = Function(r) Cell(r, name)
-                Dim desc = g.SortOrder = XRColumnSortOrder.Descending
-                If ordered Is Nothing Then
-                    ordered = If(desc, rows.OrderByDescending(key, cmp), rows.OrderBy(key, cmp))
-                Else
-                    ordered = If(desc, ordered.ThenByDescending(key, cmp), ordered.ThenBy(key, cmp))
-                End If
+                ordered = If(ordered Is Nothing, rows.OrderBy(key, cmp), ordered.ThenBy(key, cmp))
             Next
             If ordered IsNot Nothing Then rows = ordered.ToList()
         End Sub
@@ -272,7 +265,7 @@ Namespace DevExpress.XtraReports.UI
             Dim e As New PrintEventArgs()
             b.OnBeforePrint(e)
             If e.Cancel Then Return Nothing
-            Dim pb As New PrintedBand With {.BandName = b.Name, .Height = b.HeightF}
+            Dim pb As New PrintedBand With {.Height = b.HeightF}
             Dim own As New List(Of PrintedItem)
             Dim extra As New List(Of List(Of PrintedItem))
             RenderChildren(b, 0, 0, pb, own, extra)

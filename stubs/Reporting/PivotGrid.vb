@@ -9,7 +9,6 @@ Namespace DevExpress.XtraPivotGrid
     Public Enum PivotArea
         RowArea
         ColumnArea
-        FilterArea
         DataArea
     End Enum
 End Namespace
@@ -18,7 +17,7 @@ Namespace DevExpress.XtraReports.UI.PivotGrid
 
     Public Class XRPivotGridField
         Public Property Name As String = ""
-        Public Property Area As DevExpress.XtraPivotGrid.PivotArea = DevExpress.XtraPivotGrid.PivotArea.FilterArea
+        Public Property Area As DevExpress.XtraPivotGrid.PivotArea
         Public Property AreaIndex As Integer
         Public Property Caption As String = ""
         Public Property FieldName As String = ""
@@ -56,11 +55,9 @@ Namespace DevExpress.XtraReports.UI.PivotGrid
         Public Property PrintUnusedFilterFields As Boolean = True
     End Class
 
-    ''' <summary>ShowColumnGrandTotals: the "Grand Total" column at the right of each row;
-    ''' ShowRowGrandTotals: the "Grand Total" row at the bottom.</summary>
+    ''' <summary>ShowColumnGrandTotals: the "Grand Total" column at the right of each row.</summary>
     Public Class PivotGridOptionsView
         Public Property ShowColumnGrandTotals As Boolean = True
-        Public Property ShowRowGrandTotals As Boolean = True
     End Class
 
     Public Class PivotGridOptionsChartDataSource
@@ -123,7 +120,7 @@ Namespace DevExpress.XtraReports.UI
                             Return ReportPrinter.FormatValue(s, d.CellFormat.FormatString)
                         End Function
             Dim lines = rowKeys.Select(Function(k) New Object() {k, Nothing}).ToList()
-            If OptionsView.ShowRowGrandTotals AndAlso rowF.Count > 0 Then lines.Add(New Object() {Nothing, Nothing})
+            If rowF.Count > 0 Then lines.Add(New Object() {Nothing, Nothing})
             For Each l In lines
                 Dim rk = DirectCast(l(0), Object())
                 Dim inRow = Function(x As DataRow) rk Is Nothing OrElse cmp.Equals(keyOf(x, rowF), rk)

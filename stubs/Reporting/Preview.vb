@@ -15,7 +15,6 @@ Namespace DevExpress.XtraReports.UI
 
         Friend Sub New(ByVal report As XtraReport)
             Me.report = report
-            Tag = report ' the report shown, for a host that looks for it among the open forms
             Text = "Preview - " & report.GetType().Name
             Size = New Size(900, 700)
             StartPosition = FormStartPosition.CenterScreen

@@ -8,7 +8,6 @@ Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports
     Public Enum ScriptLanguage
-        CSharp
         VisualBasic
     End Enum
 End Namespace
@@ -17,7 +16,6 @@ Namespace DevExpress.XtraReports.Parameters
 
     Public Class Parameter
         Public Property Name As String = ""
-        Public Property Description As String = ""
         Public Property Type As Type = GetType(String)
         Public Property Value As Object
         Public Property Visible As Boolean = True
@@ -102,7 +100,7 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         ''' <summary>The pages of the last CreateDocument.</summary>
-        Public ReadOnly Property Pages As IList(Of PrintedPage)
+        Friend ReadOnly Property Pages As IList(Of PrintedPage)
             Get
                 Return _pages
             End Get
@@ -115,7 +113,7 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         ''' <summary>Prints the report into Pages (see Engine.vb for the order of the bands).</summary>
-        Public Sub CreateDocument()
+        Friend Sub CreateDocument()
             Dim p As New ReportPrinter(Me, False)
             p.Run()
             _pages = p.Pages
@@ -128,9 +126,9 @@ Namespace DevExpress.XtraReports.UI
         ''' adds its own lines after the band's line, and a band with nothing to say writes no line.
         ''' A line holding only a form feed (ChrW(12)) separates two pages. Lines end with CR LF;
         ''' the encoding is UTF-8 without a byte order mark.</summary>
-        Public Sub ExportToText(ByVal stream As IO.Stream)
+        Public Sub ExportToText(ByVal path As String)
             CreateDocument()
-            Using w As New IO.StreamWriter(stream, New System.Text.UTF8Encoding(False), 4096, True)
+            Using w As New IO.StreamWriter(path, False, New System.Text.UTF8Encoding(False))
                 w.NewLine = vbCrLf
                 For Each pg In _pages
                     If pg.PageNumber > 1 Then w.WriteLine(ChrW(12))
@@ -138,12 +136,6 @@ Namespace DevExpress.XtraReports.UI
                         w.WriteLine(l)
                     Next
                 Next
-            End Using
-        End Sub
-
-        Public Sub ExportToText(ByVal path As String)
-            Using f As New IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.Write)
-                ExportToText(f)
             End Using
         End Sub
 

@@ -8,20 +8,17 @@ Namespace DevExpress.Utils
             Me.X = x
             Me.Y = y
         End Sub
-        Public Property X As Single
-        Public Property Y As Single
+        Friend Property X As Single
+        Friend Property Y As Single
     End Structure
 
     Public Enum DefaultBoolean
-        [True]
         [False]
         [Default]
     End Enum
 
     Public Enum FormatType
-        None
         Numeric
-        DateTime
     End Enum
 
     ''' <summary>Format of a pivot grid cell: FormatString is "f0" style or "{0:...}" style.</summary>
