@@ -54,6 +54,7 @@ Partial Public Class Rpt_Cheques_Edit
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Imprimir_Inicio()
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
 
     ''' <summary>
@@ -61,6 +62,7 @@ Partial Public Class Rpt_Cheques_Edit
     ''' update controls when the print was started from the UI.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Imprimir_Fin()
     End Sub
 

@@ -136,6 +136,38 @@ Public Class ChequesTests
         Assert.That(Cheques(Imprimir()), [Is].EqualTo({esperado}))
     End Sub
 
+    ''' <summary>The database is held while the screen is closed and the question is answered Yes:
+    ''' the load that ends after the close opens no preview.</summary>
+    <Test>
+    Public Sub Closing_during_a_print_and_answering_yes_opens_no_preview()
+        Abrir()
+        Dim respuesta As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler respuesta.Tick, Sub()
+                                       Dim pregunta As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Text = "Salir")
+                                       If pregunta IsNot Nothing Then
+                                           respuesta.Stop()
+                                           pregunta.DialogResult = DialogResult.Yes
+                                       End If
+                                   End Sub
+        Using cn As New NpgsqlConnection(Conexion)
+            cn.Open()
+            Dim bloqueo As NpgsqlTransaction = cn.BeginTransaction()
+            Call New NpgsqlCommand("LOCK TABLE cheque", cn, bloqueo).ExecuteNonQuery()
+            pantalla.btnImprimir.PerformClick()
+            respuesta.Start()
+            pantalla.Close()
+            bloqueo.Rollback()
+        End Using
+        Dim limite As Date = Date.Now.AddSeconds(60)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop While pantalla.BackgroundWorker1.IsBusy AndAlso Date.Now < limite
+        Application.DoEvents()
+        Assert.That(pantalla.IsDisposed, [Is].True)
+        Assert.That(Application.OpenForms.OfType(Of Form)().Any(Function(f) f.GetType().Name = "ReportPreviewForm"), [Is].False)
+    End Sub
+
     <Test>
     Public Sub Imprimir_shows_only_with_write_access()
         Abrir()
