@@ -70,15 +70,15 @@ Partial Public Class Rpt_Cheques_Edit
                 ' The radio value reuses the status codes of the first tab to pick which date
                 ' column is bounded; any other value adds no date condition.
                 If Me.rg.EditValue = "04" Then
-                    ' The end bound is moved to 23:59 of the last day, so checks stamped during
-                    ' that day still fall inside BETWEEN.
-                    Filtro += "AND a.fecha_emision BETWEEN '" & Definiciones.MiFecha(fechaIni.Date) & "' AND '" & Definiciones.MiFecha(fechaFin.Date.AddHours(23).AddMinutes(59)) & "' "
+                    ' The end bound is the start of the day after the last day, taken as exclusive,
+                    ' so checks stamped at any time during that day still fall inside the range.
+                    Filtro += "AND a.fecha_emision >= '" & Definiciones.MiFecha(fechaIni.Date) & "' AND a.fecha_emision < '" & Definiciones.MiFecha(fechaFin.Date.AddDays(1)) & "' "
                 ElseIf Me.rg.EditValue = "27" Then
-                    Filtro += "AND a.fecha_firma BETWEEN '" & Definiciones.MiFecha(fechaIni.Date) & "' AND '" & Definiciones.MiFecha(fechaFin.Date.AddHours(23).AddMinutes(59)) & "' "
+                    Filtro += "AND a.fecha_firma >= '" & Definiciones.MiFecha(fechaIni.Date) & "' AND a.fecha_firma < '" & Definiciones.MiFecha(fechaFin.Date.AddDays(1)) & "' "
                 ElseIf Me.rg.EditValue = "23" Then
-                    Filtro += "AND a.fecha_entrega BETWEEN '" & Definiciones.MiFecha(fechaIni.Date) & "' AND '" & Definiciones.MiFecha(fechaFin.Date.AddHours(23).AddMinutes(59)) & "' "
+                    Filtro += "AND a.fecha_entrega >= '" & Definiciones.MiFecha(fechaIni.Date) & "' AND a.fecha_entrega < '" & Definiciones.MiFecha(fechaFin.Date.AddDays(1)) & "' "
                 ElseIf Me.rg.EditValue = "28" Then
-                    Filtro += "AND a.fecha_cobro BETWEEN '" & Definiciones.MiFecha(fechaIni.Date) & "' AND '" & Definiciones.MiFecha(fechaFin.Date.AddHours(23).AddMinutes(59)) & "' "
+                    Filtro += "AND a.fecha_cobro >= '" & Definiciones.MiFecha(fechaIni.Date) & "' AND a.fecha_cobro < '" & Definiciones.MiFecha(fechaFin.Date.AddDays(1)) & "' "
                 End If
             End If
             Me.MarqueeProgressBarControl1.Visible = True

@@ -43,7 +43,7 @@ Public Class ChequesTests
         Cheque("CHQ-EMI", "01", "111", 100D, "04", #3/5/2026#, Nothing)
         Cheque("CHQ-FIR", "01", "111", 200D, "27", #2/10/2026#, #3/6/2026#)
         Cheque("CHQ-ENT", "02", "222", 300D, "23", #2/11/2026#, #3/7/2026#)
-        Cheque("CHQ-COB", "02", "222", 400D, "28", #2/12/2026#, #3/8/2026 3:30:00 PM#)
+        Cheque("CHQ-COB", "02", "222", 400D, "28", #2/12/2026#, #3/8/2026 11:59:30 PM#)
         Cheque("CHQ-SIN", "01", "111", 500D, Nothing, #4/1/2026#, Nothing)
     End Sub
 
@@ -122,7 +122,7 @@ Public Class ChequesTests
         Assert.That(Cheques(Imprimir()), [Is].EqualTo({"CHQ-EMI", "CHQ-COB"}))
     End Sub
 
-    ''' <summary>The range ends on 8 March: the cheque cashed at 15:30 that day is inside.</summary>
+    ''' <summary>The range ends on 8 March: the cheque cashed at 23:59:30 that day is inside.</summary>
     <TestCase("04", "CHQ-EMI")>
     <TestCase("27", "CHQ-FIR")>
     <TestCase("23", "CHQ-ENT")>
