@@ -1034,8 +1034,7 @@ Partial Class Rpt_Sunat_13_1_Inventario_Permanente_Valorizado
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Persist Security Info=True;User ID=sa;Password=" & _
-    "YOUR_PASSWORD"
+        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Integrated Security=True"
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'SqlDataAdapter1
