@@ -47,11 +47,11 @@ Partial Public Class Rpt_Sunat_13_1_Inventario_Permanente_Valorizado
     Private Sub GroupFooter1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupFooter1.BeforePrint
 
         ''ACTUALIZAR SALDOS
-        txtCantidadProducto_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCantidadProducto_Entrada.Summary.GetResult), 0.0, txtCantidadProducto_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadProducto_Salida.Summary.GetResult), 0.0, txtCantidadProducto_Salida.Summary.GetResult)), "n")
-        ' Math.Abs drops the sign, so 10 in and 15 out prints as 5.00, the same as 15 in and 10
-        ' out. The "n" format uses group separators and two decimals in the current culture, so
+        txtCantidadProducto_Saldo.Text = Format(IIf(IsDBNull(txtCantidadProducto_Entrada.Summary.GetResult), 0.0, txtCantidadProducto_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadProducto_Salida.Summary.GetResult), 0.0, txtCantidadProducto_Salida.Summary.GetResult), "n")
+        ' The balance keeps its sign, so 10 in and 15 out prints as -5.00, while 15 in and 10
+        ' out prints as 5.00. The "n" format uses group separators and two decimals in the current culture, so
         ' 1234.5 prints as 1,234.50 under en-US.
-        txtCostoTotalProducto_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCostoTotalProducto_Entrada.Summary.GetResult), 0.0, txtCostoTotalProducto_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalProducto_Salida.Summary.GetResult), 0.0, txtCostoTotalProducto_Salida.Summary.GetResult)), "n")
+        txtCostoTotalProducto_Saldo.Text = Format(IIf(IsDBNull(txtCostoTotalProducto_Entrada.Summary.GetResult), 0.0, txtCostoTotalProducto_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalProducto_Salida.Summary.GetResult), 0.0, txtCostoTotalProducto_Salida.Summary.GetResult), "n")
 
     End Sub
 
@@ -60,8 +60,8 @@ Partial Public Class Rpt_Sunat_13_1_Inventario_Permanente_Valorizado
     ''' </summary>
     Private Sub GroupFooter2_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupFooter2.BeforePrint
 
-        txtCantidadEstablecimiento_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCantidadEstablecimiento_Entrada.Summary.GetResult), 0.0, txtCantidadEstablecimiento_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadEstablecimiento_Salida.Summary.GetResult), 0.0, txtCantidadEstablecimiento_Salida.Summary.GetResult)), "n")
-        txtCostoTotalEstablecimiento_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCostoTotalEstablecimiento_Entrada.Summary.GetResult), 0.0, txtCostoTotalEstablecimiento_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalEstablecimiento_Salida.Summary.GetResult), 0.0, txtCostoTotalEstablecimiento_Salida.Summary.GetResult)), "n")
+        txtCantidadEstablecimiento_Saldo.Text = Format(IIf(IsDBNull(txtCantidadEstablecimiento_Entrada.Summary.GetResult), 0.0, txtCantidadEstablecimiento_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadEstablecimiento_Salida.Summary.GetResult), 0.0, txtCantidadEstablecimiento_Salida.Summary.GetResult), "n")
+        txtCostoTotalEstablecimiento_Saldo.Text = Format(IIf(IsDBNull(txtCostoTotalEstablecimiento_Entrada.Summary.GetResult), 0.0, txtCostoTotalEstablecimiento_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalEstablecimiento_Salida.Summary.GetResult), 0.0, txtCostoTotalEstablecimiento_Salida.Summary.GetResult), "n")
 
     End Sub
 
@@ -70,8 +70,8 @@ Partial Public Class Rpt_Sunat_13_1_Inventario_Permanente_Valorizado
     ''' </summary>
     Private Sub GroupFooter3_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupFooter3.BeforePrint
 
-        txtCantidadGeneral_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCantidadGeneral_Entrada.Summary.GetResult), 0.0, txtCantidadGeneral_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadGeneral_Salida.Summary.GetResult), 0.0, txtCantidadGeneral_Salida.Summary.GetResult)), "n")
-        txtCostoTotalGeneral_Saldo.Text = Format(Math.Abs(IIf(IsDBNull(txtCostoTotalGeneral_Entrada.Summary.GetResult), 0.0, txtCostoTotalGeneral_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalGeneral_Salida.Summary.GetResult), 0.0, txtCostoTotalGeneral_Salida.Summary.GetResult)), "n")
+        txtCantidadGeneral_Saldo.Text = Format(IIf(IsDBNull(txtCantidadGeneral_Entrada.Summary.GetResult), 0.0, txtCantidadGeneral_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCantidadGeneral_Salida.Summary.GetResult), 0.0, txtCantidadGeneral_Salida.Summary.GetResult), "n")
+        txtCostoTotalGeneral_Saldo.Text = Format(IIf(IsDBNull(txtCostoTotalGeneral_Entrada.Summary.GetResult), 0.0, txtCostoTotalGeneral_Entrada.Summary.GetResult) - IIf(IsDBNull(txtCostoTotalGeneral_Salida.Summary.GetResult), 0.0, txtCostoTotalGeneral_Salida.Summary.GetResult), "n")
     End Sub
 
     Private Sub txtCostoTotalGeneral_Saldo_BeforePrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles txtCostoTotalGeneral_Saldo.BeforePrint

@@ -63,18 +63,18 @@ Public Class ReglasTests
         ReportTests.Linea(lineas, "20-01-2026", "01", "F001", "701", "01", "Venta", "", "", "", "4.00", "10.00", "40.00")
     End Sub
 
-    ''' <summary>Balance = |entries - exits| per product, site and report; a missing sum counts as 0
-    ''' (P002 has no exits, Tienda Sur no entries).</summary>
+    ''' <summary>Balance = entries - exits per product, site and report, so a deficit prints negative;
+    ''' a missing sum counts as 0 (P002 has no exits, Tienda Sur no entries).</summary>
     <Test>
-    Public Sub Sunat_balance_is_the_absolute_difference_of_entries_and_exits()
+    Public Sub Sunat_balance_is_entries_less_exits()
         Dim lineas As String() = ReportTests.Imprimir("Rpt_Sunat_13_1_Inventario_Permanente_Valorizado")
         Dim productos = lineas.Where(Function(l) l.StartsWith("Total Producto :")).Select(Function(l) Valores(l)).ToArray()
         Assert.That(productos, [Is].EqualTo({
             ({"10.00", "100.00", "4.00", "40.00", "6.00", "60.00"}),
             ({"5.00", "60.00", "0.00", "0.00", "5.00", "60.00"}),
-            ({"0.00", "0.00", "3.00", "30.00", "3.00", "30.00"})}))
+            ({"0.00", "0.00", "3.00", "30.00", "-3.00", "-30.00"})}))
         Dim sitios = lineas.Where(Function(l) l.StartsWith("Total Estabecimiento :")).Select(Function(l) Valores(l)).ToArray()
-        Assert.That(sitios, [Is].EqualTo({({"15.00", "160.00", "4.00", "40.00", "11.00", "120.00"}), ({"0.00", "0.00", "3.00", "30.00", "3.00", "30.00"})}))
+        Assert.That(sitios, [Is].EqualTo({({"15.00", "160.00", "4.00", "40.00", "11.00", "120.00"}), ({"0.00", "0.00", "3.00", "30.00", "-3.00", "-30.00"})}))
         Assert.That(Valores(ReportTests.Linea(lineas, "Total General :")), [Is].EqualTo({"15.00", "160.00", "7.00", "70.00", "8.00", "90.00"}))
     End Sub
 
