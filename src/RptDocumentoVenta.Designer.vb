@@ -296,8 +296,7 @@ Partial Class RptDocumentoVenta
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Persist Security Info=True;User ID=sa;Password=" & _
-    "<password>"
+        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Integrated Security=True"
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'SqlDataAdapter1

@@ -287,7 +287,7 @@ Partial Class Rpt_Comprobante_Retencion_Ecuador
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Persist Security Info=True;User ID=sa;Password=<password>"
+        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Integrated Security=True"
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'SqlDataAdapter1

@@ -358,8 +358,7 @@ Partial Class Rpt_Documentos_Detraccion
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Persist Security Info=True;User ID=sa;Password=" & _
-    "<password>"
+        Me.SqlConnection1.ConnectionString = "Data Source=.;Initial Catalog=mb;Integrated Security=True"
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'SqlDataAdapter1
