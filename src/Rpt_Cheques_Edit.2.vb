@@ -19,7 +19,7 @@ Partial Public Class Rpt_Cheques_Edit
     ''' While a print runs in the background, closing asks first. Yes requests cancellation and lets
     ''' the form close, while No or Cancel keeps the form open.
     ''' </summary>
-    Private Sub Con_Analisis_Logistico_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Rpt_Cheques_Edit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If BackgroundWorker1.IsBusy() Then
             If MessageBox.Show("¿Desea Cancelar la Impresion?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
                 ' CancelAsync only sets CancellationPending, so the work stops only where the
@@ -31,7 +31,7 @@ Partial Public Class Rpt_Cheques_Edit
         End If
     End Sub
 
-    Private Sub Man_Parametro_PuntoVenta_Edit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Rpt_Cheques_Edit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicio()
     End Sub
 
