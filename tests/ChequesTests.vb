@@ -62,16 +62,21 @@ Public Class ChequesTests
         Return pantalla
     End Function
 
-    ''' <summary>Presses Imprimir, waits for the load to end and returns the printed preview's text,
-    ''' or Nothing when no preview opened.</summary>
-    Private Function Imprimir() As String
-        pantalla.btnImprimir.PerformClick()
+    ''' <summary>Lets the screen's background load end (at most a minute) and its completion run.</summary>
+    Private Sub EsperarCarga()
         Dim limite As Date = Date.Now.AddSeconds(60)
         Do
             Application.DoEvents()
             Thread.Sleep(20)
         Loop While pantalla.BackgroundWorker1.IsBusy AndAlso Date.Now < limite
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses Imprimir, waits for the load to end and returns the printed preview's text,
+    ''' or Nothing when no preview opened.</summary>
+    Private Function Imprimir() As String
+        pantalla.btnImprimir.PerformClick()
+        EsperarCarga()
         Dim vista As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "ReportPreviewForm")
         If vista Is Nothing Then Return Nothing
         ' The report that the preview window shows, kept in its private field.
@@ -158,12 +163,7 @@ Public Class ChequesTests
             pantalla.Close()
             bloqueo.Rollback()
         End Using
-        Dim limite As Date = Date.Now.AddSeconds(60)
-        Do
-            Application.DoEvents()
-            Thread.Sleep(20)
-        Loop While pantalla.BackgroundWorker1.IsBusy AndAlso Date.Now < limite
-        Application.DoEvents()
+        EsperarCarga()
         Assert.That(pantalla.IsDisposed, [Is].True)
         Assert.That(Application.OpenForms.OfType(Of Form)().Any(Function(f) f.GetType().Name = "ReportPreviewForm"), [Is].False)
     End Sub
