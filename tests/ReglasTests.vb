@@ -38,20 +38,20 @@ Public Class ReglasTests
         Assert.That(Valores(ReportTests.Linea(lineas, "Total General S/. :")).Skip(4).Take(2), [Is].EqualTo({"12.00%", "4.00%"}))
     End Sub
 
-    ''' <summary>Sixty documents of 1,000.00 soles run to two pages; the general totals cover both, and
-    ''' the dollar total of 0 prints 0.00%.</summary>
+    ''' <summary>Sixty documents of 1,000.00 soles (300.00 dollars) run to two pages; the general soles,
+    ''' dollar and detraction totals cover both.</summary>
     <Test>
     Public Sub Detraccion_general_totals_cover_every_page()
         Dim filas As New System.Text.StringBuilder()
         For i As Integer = 1 To 60
             filas.Append("<TB_DOCUMENTOS_DETRACCION><proyecto>P</proyecto><idproyecto>1</idproyecto><persona>Q</persona><idpersona>1</idpersona><doc>F-" & i & "</doc><mon>S/.</mon><codigo_moneda>01</codigo_moneda>" &
-                "<total>1000.00</total><detraccion>100.00</detraccion><neto_pagar>900.00</neto_pagar><total_soles>1000.00</total_soles><detraccion_soles>100.00</detraccion_soles><total_dolares>0</total_dolares><detraccion_dolares>0</detraccion_dolares></TB_DOCUMENTOS_DETRACCION>")
+                "<total>1000.00</total><detraccion>100.00</detraccion><neto_pagar>900.00</neto_pagar><total_soles>1000.00</total_soles><detraccion_soles>100.00</detraccion_soles><total_dolares>300.00</total_dolares><detraccion_dolares>30.00</detraccion_dolares></TB_DOCUMENTOS_DETRACCION>")
         Next
         Dim datos As String = Path.GetTempFileName()
         File.WriteAllText(datos, "<DT_Cuentas_Por_Pagar xmlns=""http://tempuri.org/DT_Cuentas_Por_Pagar.xsd"">" & filas.ToString() & "</DT_Cuentas_Por_Pagar>")
         Dim lineas As String() = ReportTests.ImprimirArchivo("Rpt_Documentos_Detraccion", datos)
         Assert.That(lineas.Count(Function(l) l = ChrW(12)), [Is].EqualTo(1))
-        Assert.That(Valores(ReportTests.Linea(lineas, "Total General S/. :")), [Is].EqualTo({"60,000.00", "0.00", "0.00", "6,000.00", "0.00%", "10.00%", "54,000.00"}))
+        Assert.That(Valores(ReportTests.Linea(lineas, "Total General S/. :")), [Is].EqualTo({"60,000.00", "18,000.00", "1,800.00", "6,000.00", "10.00%", "10.00%", "54,000.00"}))
     End Sub
 
     <Test>
